@@ -1,4 +1,549 @@
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://milevex.com/")>  _
+Partial Public Class AuthenticationHeader
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="RegistrarVenta", WrapperNamespace:="http://milevex.com/", IsWrapped:=true)>  _
+Partial Public Class RegistrarVentaRequest
+    
+    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://milevex.com/")>  _
+    Public AuthenticationHeader As AuthenticationHeader
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=0)>  _
+    Public numero As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=1)>  _
+    Public estacion As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=2)>  _
+    Public fecha As Date
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=3)>  _
+    Public idbomba As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=4)>  _
+    Public idproducto As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=5)>  _
+    Public producto As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=6)>  _
+    Public precio As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=7)>  _
+    Public preciopublico As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=8)>  _
+    Public cantidad As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=9)>  _
+    Public importe As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=10)>  _
+    Public iva As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=11)>  _
+    Public total As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=12)>  _
+    Public tipo As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal AuthenticationHeader As AuthenticationHeader, ByVal numero As String, ByVal estacion As Integer, ByVal fecha As Date, ByVal idbomba As Integer, ByVal idproducto As Integer, ByVal producto As String, ByVal precio As Single, ByVal preciopublico As Single, ByVal cantidad As Single, ByVal importe As Single, ByVal iva As Single, ByVal total As Single, ByVal tipo As String)
+        MyBase.New
+        Me.AuthenticationHeader = AuthenticationHeader
+        Me.numero = numero
+        Me.estacion = estacion
+        Me.fecha = fecha
+        Me.idbomba = idbomba
+        Me.idproducto = idproducto
+        Me.producto = producto
+        Me.precio = precio
+        Me.preciopublico = preciopublico
+        Me.cantidad = cantidad
+        Me.importe = importe
+        Me.iva = iva
+        Me.total = total
+        Me.tipo = tipo
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="RegistrarVentaResponse", WrapperNamespace:="http://milevex.com/", IsWrapped:=true)>  _
+Partial Public Class RegistrarVentaResponse
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=0)>  _
+    Public RegistrarVentaResult As Boolean
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=1)>  _
+    Public venta As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=2)>  _
+    Public respuesta As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=3)>  _
+    Public mensaje As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal RegistrarVentaResult As Boolean, ByVal venta As String, ByVal respuesta As String, ByVal mensaje As String)
+        MyBase.New
+        Me.RegistrarVentaResult = RegistrarVentaResult
+        Me.venta = venta
+        Me.respuesta = respuesta
+        Me.mensaje = mensaje
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="RegistrarVentaCampoExtra", WrapperNamespace:="http://milevex.com/", IsWrapped:=true)>  _
+Partial Public Class RegistrarVentaCampoExtraRequest
+    
+    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://milevex.com/")>  _
+    Public AuthenticationHeader As AuthenticationHeader
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=0)>  _
+    Public numero As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=1)>  _
+    Public estacion As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=2)>  _
+    Public fecha As Date
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=3)>  _
+    Public idbomba As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=4)>  _
+    Public idproducto As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=5)>  _
+    Public producto As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=6)>  _
+    Public precio As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=7)>  _
+    Public preciopublico As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=8)>  _
+    Public cantidad As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=9)>  _
+    Public importe As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=10)>  _
+    Public iva As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=11)>  _
+    Public total As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=12)>  _
+    Public tipo As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=13)>  _
+    Public rfc As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=14)>  _
+    Public tipotarjeta As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal AuthenticationHeader As AuthenticationHeader, ByVal numero As String, ByVal estacion As Integer, ByVal fecha As Date, ByVal idbomba As Integer, ByVal idproducto As Integer, ByVal producto As String, ByVal precio As Single, ByVal preciopublico As Single, ByVal cantidad As Single, ByVal importe As Single, ByVal iva As Single, ByVal total As Single, ByVal tipo As String, ByVal rfc As String, ByVal tipotarjeta As String)
+        MyBase.New
+        Me.AuthenticationHeader = AuthenticationHeader
+        Me.numero = numero
+        Me.estacion = estacion
+        Me.fecha = fecha
+        Me.idbomba = idbomba
+        Me.idproducto = idproducto
+        Me.producto = producto
+        Me.precio = precio
+        Me.preciopublico = preciopublico
+        Me.cantidad = cantidad
+        Me.importe = importe
+        Me.iva = iva
+        Me.total = total
+        Me.tipo = tipo
+        Me.rfc = rfc
+        Me.tipotarjeta = tipotarjeta
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="RegistrarVentaCampoExtraResponse", WrapperNamespace:="http://milevex.com/", IsWrapped:=true)>  _
+Partial Public Class RegistrarVentaCampoExtraResponse
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=0)>  _
+    Public RegistrarVentaCampoExtraResult As Boolean
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=1)>  _
+    Public venta As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=2)>  _
+    Public respuesta As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=3)>  _
+    Public mensaje As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal RegistrarVentaCampoExtraResult As Boolean, ByVal venta As String, ByVal respuesta As String, ByVal mensaje As String)
+        MyBase.New
+        Me.RegistrarVentaCampoExtraResult = RegistrarVentaCampoExtraResult
+        Me.venta = venta
+        Me.respuesta = respuesta
+        Me.mensaje = mensaje
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="RegistrarVentaCampoExtrayPromocion", WrapperNamespace:="http://milevex.com/", IsWrapped:=true)>  _
+Partial Public Class RegistrarVentaCampoExtrayPromocionRequest
+    
+    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://milevex.com/")>  _
+    Public AuthenticationHeader As AuthenticationHeader
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=0)>  _
+    Public numero As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=1)>  _
+    Public estacion As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=2)>  _
+    Public fecha As Date
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=3)>  _
+    Public idbomba As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=4)>  _
+    Public idproducto As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=5)>  _
+    Public producto As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=6)>  _
+    Public precio As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=7)>  _
+    Public preciopublico As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=8)>  _
+    Public cantidad As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=9)>  _
+    Public importe As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=10)>  _
+    Public iva As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=11)>  _
+    Public total As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=12)>  _
+    Public tipo As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=13)>  _
+    Public rfc As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=14)>  _
+    Public tipotarjeta As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=15)>  _
+    Public promocion As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=16)>  _
+    Public ventauccv As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal AuthenticationHeader As AuthenticationHeader, ByVal numero As String, ByVal estacion As Integer, ByVal fecha As Date, ByVal idbomba As Integer, ByVal idproducto As Integer, ByVal producto As String, ByVal precio As Single, ByVal preciopublico As Single, ByVal cantidad As Single, ByVal importe As Single, ByVal iva As Single, ByVal total As Single, ByVal tipo As String, ByVal rfc As String, ByVal tipotarjeta As String, ByVal promocion As String, ByVal ventauccv As String)
+        MyBase.New
+        Me.AuthenticationHeader = AuthenticationHeader
+        Me.numero = numero
+        Me.estacion = estacion
+        Me.fecha = fecha
+        Me.idbomba = idbomba
+        Me.idproducto = idproducto
+        Me.producto = producto
+        Me.precio = precio
+        Me.preciopublico = preciopublico
+        Me.cantidad = cantidad
+        Me.importe = importe
+        Me.iva = iva
+        Me.total = total
+        Me.tipo = tipo
+        Me.rfc = rfc
+        Me.tipotarjeta = tipotarjeta
+        Me.promocion = promocion
+        Me.ventauccv = ventauccv
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="RegistrarVentaCampoExtrayPromocionResponse", WrapperNamespace:="http://milevex.com/", IsWrapped:=true)>  _
+Partial Public Class RegistrarVentaCampoExtrayPromocionResponse
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=0)>  _
+    Public RegistrarVentaCampoExtrayPromocionResult As Boolean
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=1)>  _
+    Public venta As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=2)>  _
+    Public respuesta As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=3)>  _
+    Public mensaje As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal RegistrarVentaCampoExtrayPromocionResult As Boolean, ByVal venta As String, ByVal respuesta As String, ByVal mensaje As String)
+        MyBase.New
+        Me.RegistrarVentaCampoExtrayPromocionResult = RegistrarVentaCampoExtrayPromocionResult
+        Me.venta = venta
+        Me.respuesta = respuesta
+        Me.mensaje = mensaje
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="RegistrarEstatusUCCVPs2Activo", WrapperNamespace:="http://milevex.com/", IsWrapped:=true)>  _
+Partial Public Class RegistrarEstatusUCCVPs2ActivoRequest
+    
+    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://milevex.com/")>  _
+    Public AuthenticationHeader As AuthenticationHeader
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=0)>  _
+    Public notanque As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=1)>  _
+    Public claveProducto As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=2)>  _
+    Public estacion As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=3)>  _
+    Public fecha As Date
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=4)>  _
+    Public volumen As Single
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=5)>  _
+    Public temperatura As Single
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal AuthenticationHeader As AuthenticationHeader, ByVal notanque As String, ByVal claveProducto As String, ByVal estacion As Integer, ByVal fecha As Date, ByVal volumen As Single, ByVal temperatura As Single)
+        MyBase.New
+        Me.AuthenticationHeader = AuthenticationHeader
+        Me.notanque = notanque
+        Me.claveProducto = claveProducto
+        Me.estacion = estacion
+        Me.fecha = fecha
+        Me.volumen = volumen
+        Me.temperatura = temperatura
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="RegistrarEstatusUCCVPs2ActivoResponse", WrapperNamespace:="http://milevex.com/", IsWrapped:=true)>  _
+Partial Public Class RegistrarEstatusUCCVPs2ActivoResponse
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=0)>  _
+    Public RegistrarEstatusUCCVPs2ActivoResult As Boolean
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=1)>  _
+    Public mensaje As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=2)>  _
+    Public respuesta As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal RegistrarEstatusUCCVPs2ActivoResult As Boolean, ByVal mensaje As String, ByVal respuesta As String)
+        MyBase.New
+        Me.RegistrarEstatusUCCVPs2ActivoResult = RegistrarEstatusUCCVPs2ActivoResult
+        Me.mensaje = mensaje
+        Me.respuesta = respuesta
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="RegistrarVentaProducto", WrapperNamespace:="http://milevex.com/", IsWrapped:=true)>  _
+Partial Public Class RegistrarVentaProductoRequest
+    
+    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://milevex.com/")>  _
+    Public AuthenticationHeader As AuthenticationHeader
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=0)>  _
+    Public claveProducto As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=1)>  _
+    Public estacion As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=2)>  _
+    Public fecha As Date
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=3)>  _
+    Public volumen As Single
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal AuthenticationHeader As AuthenticationHeader, ByVal claveProducto As String, ByVal estacion As Integer, ByVal fecha As Date, ByVal volumen As Single)
+        MyBase.New
+        Me.AuthenticationHeader = AuthenticationHeader
+        Me.claveProducto = claveProducto
+        Me.estacion = estacion
+        Me.fecha = fecha
+        Me.volumen = volumen
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="RegistrarVentaProductoResponse", WrapperNamespace:="http://milevex.com/", IsWrapped:=true)>  _
+Partial Public Class RegistrarVentaProductoResponse
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=0)>  _
+    Public RegistrarVentaProductoResult As Boolean
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=1)>  _
+    Public mensaje As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=2)>  _
+    Public respuesta As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal RegistrarVentaProductoResult As Boolean, ByVal mensaje As String, ByVal respuesta As String)
+        MyBase.New
+        Me.RegistrarVentaProductoResult = RegistrarVentaProductoResult
+        Me.mensaje = mensaje
+        Me.respuesta = respuesta
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="RegistrarEstatus", WrapperNamespace:="http://milevex.com/", IsWrapped:=true)>  _
+Partial Public Class RegistrarEstatusRequest
+    
+    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://milevex.com/")>  _
+    Public AuthenticationHeader As AuthenticationHeader
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=0)>  _
+    Public estacion As Integer
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal AuthenticationHeader As AuthenticationHeader, ByVal estacion As Integer)
+        MyBase.New
+        Me.AuthenticationHeader = AuthenticationHeader
+        Me.estacion = estacion
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="RegistrarEstatusResponse", WrapperNamespace:="http://milevex.com/", IsWrapped:=true)>  _
+Partial Public Class RegistrarEstatusResponse
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=0)>  _
+    Public RegistrarEstatusResult As Boolean
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=1)>  _
+    Public respuesta As String
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=2)>  _
+    Public mensaje As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal RegistrarEstatusResult As Boolean, ByVal respuesta As String, ByVal mensaje As String)
+        MyBase.New
+        Me.RegistrarEstatusResult = RegistrarEstatusResult
+        Me.respuesta = respuesta
+        Me.mensaje = mensaje
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="RegistrarTanqueAutoabasto", WrapperNamespace:="http://milevex.com/", IsWrapped:=true)>  _
+Partial Public Class RegistrarTanqueAutoabastoRequest
+    
+    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://milevex.com/")>  _
+    Public AuthenticationHeader As AuthenticationHeader
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=0)>  _
+    Public idcliente As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=1)>  _
+    Public idtanque As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=2)>  _
+    Public capacidad As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=3)>  _
+    Public lecturaocio As Integer
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://milevex.com/", Order:=4)>  _
+    Public lecturalitros As Decimal
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal AuthenticationHeader As AuthenticationHeader, ByVal idcliente As Integer, ByVal idtanque As Integer, ByVal capacidad As Integer, ByVal lecturaocio As Integer, ByVal lecturalitros As Decimal)
+        MyBase.New
+        Me.AuthenticationHeader = AuthenticationHeader
+        Me.idcliente = idcliente
+        Me.idtanque = idtanque
+        Me.capacidad = capacidad
+        Me.lecturaocio = lecturaocio
+        Me.lecturalitros = lecturalitros
+    End Sub
+End Class
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ServiceModel.MessageContractAttribute(WrapperName:="RegistrarTanqueAutoabastoResponse", WrapperNamespace:="http://milevex.com/", IsWrapped:=true)>  _
