@@ -132,7 +132,8 @@ Public Class ContadosService
     End Function
 
     Public Function LoginUsuarios(request As LoginUsuariosRequest) As LoginUsuariosResponse Implements ContadosServiceSoap.LoginUsuarios
-        If request.password IsNot Nothing AndAlso ConfigurationManager.AppSettings("usuario:" & request.usuario) = request.password Then
+        Dim clave = ConfigurationManager.AppSettings("usuario:" & request.usuario)
+        If clave IsNot Nothing AndAlso clave.Equals(request.password) Then
             Return New LoginUsuariosResponse(True, "Bienvenido " & request.usuario, Nothing)
         End If
         Return New LoginUsuariosResponse(False, Nothing, "Usuario o contrasena incorrectos")
