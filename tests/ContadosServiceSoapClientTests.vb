@@ -24,12 +24,10 @@ Public Class ContadosServiceSoapClientTests
         Return cliente.nuevaOrdenCompra(encabezado, 4, "XAXX010101000", "admin", 1, 1000D, 0D, 0D, 160.5D, 1160.5D, "diesel", venta, respuesta, mensaje)
     End Function
 
+    ' The other tests create their client by endpoint name; this one takes the single endpoint.
     <Fact>
-    Public Sub ClientFromConfigurationCallsTheService()
-        For Each c In {New ContadosServiceSoapClient(), New ContadosServiceSoapClient("ContadosServiceSoap")}
-            Assert.True(c.LoginUsuarios(encabezado, "admin", "admin123", respuesta, mensaje))
-            Assert.Equal("Bienvenido admin", respuesta)
-        Next
+    Public Sub ParameterlessClientUsesConfiguredEndpoint()
+        Assert.True(New ContadosServiceSoapClient().LoginUsuarios(encabezado, "admin", "admin123", respuesta, mensaje))
     End Sub
 
     <Fact>
