@@ -14,14 +14,14 @@ Public Class ContadosServiceSoapClientTests
 
     Private ReadOnly cliente As New ContadosServiceSoapClient("ContadosServiceSoap")
     Private ReadOnly encabezado As New AuthenticationHeader()
-    Private venta, respuesta, mensaje As String
+    Private venta, idordencompra, respuesta, mensaje As String
 
     Private Function RegistrarVenta(numero As String, fecha As Date, Optional c As ContadosServiceSoapClient = Nothing) As Boolean
         Return If(c, cliente).RegistrarVenta(encabezado, numero, 12, fecha, 3, 1, "Magna", 21.5F, 23.99F, 40, 860, 137.6F, 997.6F, "contado", venta, respuesta, mensaje)
     End Function
 
     Private Function NuevaOrden() As Boolean
-        Return cliente.nuevaOrdenCompra(encabezado, 4, "XAXX010101000", "admin", 1, 1000D, 0D, 0D, 160.5D, 1160.5D, "diesel", venta, respuesta, mensaje)
+        Return cliente.nuevaOrdenCompra(encabezado, 4, "XAXX010101000", "admin", 1, 1000D, 0D, 0D, 160.5D, 1160.5D, "diesel", idordencompra, respuesta, mensaje)
     End Function
 
     ' The other tests create their client by endpoint name; this one takes the single endpoint.
@@ -150,14 +150,13 @@ Public Class ContadosServiceSoapClientTests
     Public Sub consultaOrdenEstatusFindsPlacedOrder()
         NuevaOrden()
         Dim registrada = respuesta
-        Assert.True(cliente.consultaOrdenEstatus(encabezado, venta, respuesta, mensaje))
+        Assert.True(cliente.consultaOrdenEstatus(encabezado, idordencompra, respuesta, mensaje))
         Assert.Equal("Registrada: " & registrada, respuesta)
     End Sub
 
     <Fact>
     Public Sub nuevaOrdenCompraReturnsOrderId()
-        Dim idordencompra As String = "previo"
-        Assert.True(cliente.nuevaOrdenCompra(encabezado, 4, "XAXX010101000", "admin", 1, 1000D, 0D, 0D, 160.5D, 1160.5D, "diesel", idordencompra, respuesta, mensaje))
+        Assert.True(NuevaOrden())
         Assert.Matches("^\d+$", idordencompra)
         Assert.StartsWith("orden de compra de la sucursal 4 al proveedor XAXX010101000 por admin: moneda 1, subtotal 1000, ", respuesta)
         Assert.Equal("Orden de compra registrada", mensaje)
