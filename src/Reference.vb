@@ -1244,7 +1244,7 @@ Partial Public Class nuevaOrdenCompraRequest
     End Sub
     
     ''' <summary>
-    ''' Parameters follow the header and then the body Order. Nine of the ten body values share
+    ''' Parameters follow the header and then the body Order. Seven of the ten body values share
     ''' a type with a neighbour, such as the five Decimal amounts, so swapping two of them still
     ''' compiles and the service receives the amounts under the wrong names.
     ''' </summary>
